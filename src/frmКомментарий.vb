@@ -1,0 +1,3 @@
+Public Class frmКомментарий
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,4 @@
+Public Class frmСотрудник
+    Inherits System.Windows.Forms.Form
+    Public Добавить As Boolean
+End Class
