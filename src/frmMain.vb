@@ -272,8 +272,8 @@ Err_Handler:
     Private Sub frmТабель_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         With Grid1
             ' The saved month is a row index into Grid1. A value past the end falls back to the
-            ' last row.
-            If My.Settings.ТекущийМесяц > .RowCount - 1 Then
+            ' last row; with no months nothing is selected.
+            If .RowCount > 0 AndAlso My.Settings.ТекущийМесяц > .RowCount - 1 Then
                 .CurrentCell = .Item("Месяц", .RowCount - 1)
                 .FirstDisplayedScrollingRowIndex = .CurrentRow.Index
             ElseIf .RowCount > 0 Then

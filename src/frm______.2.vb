@@ -10,6 +10,9 @@ Partial Public Class frmТабель
 
     Public Sub New()
         InitializeComponent()
+        ' Mono drops a BindingSource's DataMember when its parent BindingSource is still in
+        ' BeginInit, as InitializeComponent leaves it; set again, it follows the current month.
+        TblДатаtblСотрудникиBindingSource.DataMember = "tblДата_tblСотрудники"
         Me.SuspendLayout()
         mdlMain.SetDoubleBuffered(Grid1)
         mdlMain.SetDoubleBuffered(Grid2)
@@ -21,7 +24,7 @@ Partial Public Class frmТабель
             Case MsgBoxResult.Yes
                 ' The selected month row is saved so it can be restored on the next start.
                 ' Answering No cancels closing.
-                My.Settings.ТекущийМесяц = Grid1.CurrentRow.Index
+                If Grid1.CurrentRow IsNot Nothing Then My.Settings.ТекущийМесяц = Grid1.CurrentRow.Index
                 e.Cancel = False
                 My.Forms.frmSplash.Close()
             Case MsgBoxResult.No
@@ -49,6 +52,11 @@ Partial Public Class frmТабель
         Dim Month As Integer = 0
         Dim DaysInMonth As Integer
 
+        ' Mono's BindingSource hears no change of month when the first month is loaded or added,
+        ' and Grid2 keeps the columns it found before there was a month: EndInit makes the
+        ' BindingSource take the current month's employees, and binding Grid2 again finds them.
+        CType(TblДатаtblСотрудникиBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Grid2.DataSource = Nothing : Grid2.DataSource = TblДатаtblСотрудникиBindingSource
         mLabel.Text = Cur("Месяц", e.RowIndex).Value.ToString & " " & Cur("Год", e.RowIndex).Value.ToString & " года"
         Year = Val(Cur("Год", e.RowIndex).Value)
 
