@@ -52,6 +52,10 @@ Partial Public Class frmТабель
         Dim Month As Integer = 0
         Dim DaysInMonth As Integer
 
+        ' While a month row is being removed, Mono enters the next row by its old index, which holds
+        ' no month any more; УдалитьМесяц enters the current month once the row is gone.
+        If Cur("ДатаID", e.RowIndex).Value Is Nothing Then Exit Sub
+
         ' Mono's BindingSource hears no change of month when the first month is loaded or added,
         ' and Grid2 keeps the columns it found before there was a month: EndInit makes the
         ' BindingSource take the current month's employees, and binding Grid2 again finds them.
@@ -122,6 +126,9 @@ Partial Public Class frmТабель
         Obj = DataSet1.tblДата.FindByДатаID(Cur("ДатаID", e.RowIndex).Value).Item("Выходные")
         If Obj Is DBNull.Value Then Obj = Nothing
         РасставитьВыходные(Obj)
+        ' Mono raises no RowsAdded for bound rows, so the month's rows are coloured here, once
+        ' its day columns and days off are set.
+        Grid2_RowsAdded(Grid2, New DataGridViewRowsAddedEventArgs(0, Grid2.RowCount))
 
     End Sub
 
@@ -229,6 +236,7 @@ Partial Public Class frmТабель
             With Me.DataSet1.tblДата
                 .Rows.Remove(.FindByДатаID(Grid1("ДатаID", Grid1.CurrentRow.Index).Value))
             End With
+            If Grid1.CurrentRow IsNot Nothing Then Grid1_RowEnter(Grid1, New DataGridViewCellEventArgs(0, Grid1.CurrentRow.Index))
             mdlMain.WriteXML(Me.DataSet1, mdlMain.DatabaseName)
         End If
     End Sub

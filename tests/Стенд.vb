@@ -40,11 +40,11 @@ Friend Module Стенд
         Таймер.Start()
     End Sub
 
-    ''' <summary>Answers the next message box with its button Кнопка ("Yes" or "No").</summary>
+    ''' <summary>Answers the next message box with its button Кнопка (the text "Yes" or "No").</summary>
     Sub Ответить(Кнопка As String)
         КогдаОткроется(Of Form)(
             Sub(Окно)
-                CType(Окно.Controls.Find(Кнопка, True)(0), Button).PerformClick()
+                Окно.Controls.OfType(Of Button).First(Function(b) b.Text = Кнопка).PerformClick()
             End Sub)
     End Sub
 
@@ -66,4 +66,26 @@ Friend Module Стенд
             Return Строка
         End With
     End Function
+
+    ''' <summary>
+    ''' Makes январь 2024 (31 days; days off 6, 7, 13, 14, 20, 21, 27, 28) the current month through
+    ''' New month after a декабрь 2023 holding one employee "С1", "С2"… per mode.
+    ''' </summary>
+    Sub Январь2024(Форма As frmТабель, ParamArray Режимы As String())
+        Форма.НовыйМесяцToolStripMenuItem.PerformClick()
+        Форма.DataSet1.tblДата.Rows(0)("Месяц") = "декабрь"
+        Форма.DataSet1.tblДата.Rows(0)("Год") = "2023"
+        For i As Integer = 0 To Режимы.Length - 1
+            ДобавитьСотрудника(Форма, "С" & (i + 1), Режимы(i))
+        Next
+        Форма.НовыйМесяцToolStripMenuItem.PerformClick()
+    End Sub
+
+    ''' <summary>Lets the window's Timer1 enable the commands that fit the current cell.</summary>
+    Sub Подождать()
+        Dim Конец As Date = Now.AddMilliseconds(100)
+        While Now < Конец
+            Application.DoEvents()
+        End While
+    End Sub
 End Module
