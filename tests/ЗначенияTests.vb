@@ -7,27 +7,11 @@ Public Class ЗначенияTests
         ЗакрытьТабель()
     End Sub
 
-    ' Timer1 of the main window enables the commands for the current cell; a disabled item ignores PerformClick.
-    Private Sub Нажать(Пункт As ToolStripMenuItem)
-        Dim Срок As Date = Now.AddSeconds(2)
-        Do
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop Until Пункт.Enabled Or Now > Срок
-        Пункт.PerformClick()
-    End Sub
-
     <Fact>
     Public Sub Values_PutCodeOverDaysAndCountThemAsAbsence()
         ' January 2024 has 31 days, so the rotation 1, 5, 2, 3, 4 runs from day 1 to 31.
         Dim Форма As frmТабель = ОткрытьТабель()
-        Форма.НовыйМесяцToolStripMenuItem.PerformClick()
-        With Форма.DataSet1.tblДата.Rows(0)
-            .Item("Месяц") = "декабрь"
-            .Item("Год") = "2023"
-        End With
-        Форма.НовыйМесяцToolStripMenuItem.PerformClick()
-        ДобавитьСотрудника(Форма, "Иванов", "281")
+        Январь2024(Форма, "281")
         Нажать(Форма.ВесьМесяцToolStripMenuItem)
         ' 19 days hold 1, 2 or 3; the "1" on day 1 belongs to December; СледМесяц is "5".
         Assert.Equal("18", Форма.Grid2("ИтогоМолоко", 0).Value)
@@ -50,7 +34,7 @@ Public Class ЗначенияTests
 
         Assert.Equal("От - отпуск", Описание)
         Assert.Equal(3D, С)
-        Dim Строка As DataRow = Сохранено().tblСотрудники.Select("ФИО = 'Иванов'")(0)
+        Dim Строка As DataRow = Сохранено().tblСотрудники.Select("ФИО = 'С1'").Last()
         Assert.Equal({"5", "От", "От", "От", "1"}, Enumerable.Range(2, 5).Select(Function(d) Строка("д" & d).ToString).ToArray)
         Assert.Equal({"5", "2", "3", "4", "1"}, Enumerable.Range(2, 5).Select(Function(d) Строка("s" & d).ToString).ToArray)
         ' Days 3 ("2") and 4 ("3") no longer count.

@@ -21,9 +21,7 @@ Public Class СотрудникTests
                 End Try
                 If Окно.Visible Then Окно.ОтменаButton.PerformClick()
             End Sub)
-        ' The main window's timer enables the menu items for the current row, as a user sees them.
-        System.Threading.Thread.Sleep(50) : Application.DoEvents()
-        Пункт.PerformClick()
+        Нажать(Пункт)
         If Ошибка IsNot Nothing Then Throw Ошибка
     End Sub
 

@@ -81,11 +81,17 @@ Friend Module Стенд
         Форма.НовыйМесяцToolStripMenuItem.PerformClick()
     End Sub
 
-    ''' <summary>Lets the window's Timer1 enable the commands that fit the current cell.</summary>
-    Sub Подождать()
-        Dim Конец As Date = Now.AddMilliseconds(100)
-        While Now < Конец
+    ''' <summary>
+    ''' Clicks Пункт once the window's Timer1 has enabled it for the current cell, as a user sees
+    ''' it (a disabled item ignores PerformClick); Ответ, where given, answers the question it asks.
+    ''' </summary>
+    Sub Нажать(Пункт As ToolStripMenuItem, Optional Ответ As String = Nothing)
+        Dim Срок As Date = Now.AddSeconds(2)
+        Do
             Application.DoEvents()
-        End While
+            Threading.Thread.Sleep(10)
+        Loop Until Пункт.Enabled Or Now > Срок
+        If Ответ IsNot Nothing Then Ответить(Ответ)
+        Пункт.PerformClick()
     End Sub
 End Module

@@ -102,14 +102,12 @@ Public Class ТабельTests
         Dim Форма As frmТабель = ОткрытьТабель()
         Январь2024(Форма, "281")
 
-        Ответить("No")
-        Форма.УдалитьМесяцToolStripMenuItem.PerformClick()
+        Нажать(Форма.УдалитьМесяцToolStripMenuItem, "No")
         Assert.Equal(2, Форма.DataSet1.tblДата.Count)
 
         ' The month before the last one goes; the last one becomes the current month.
         Форма.Grid1.CurrentCell = Форма.Grid1("Месяц", 0)
-        Ответить("Yes")
-        Форма.УдалитьМесяцToolStripMenuItem.PerformClick()
+        Нажать(Форма.УдалитьМесяцToolStripMenuItem, "Yes")
         Assert.Equal("январь 2024 года", Форма.mLabel.Text)
         Dim Сохр As DataSet1 = Сохранено()
         Assert.Equal({"январь"}, Сохр.tblДата.Rows.Cast(Of DataRow).Select(Function(r) r("Месяц").ToString).ToArray)
@@ -121,10 +119,8 @@ Public Class ТабельTests
         Dim Форма As frmТабель = ОткрытьТабель()
         Январь2024(Форма, "281", "282", "051")
         Форма.Grid2.CurrentCell = Форма.Grid2("Д1", 1)
-        Подождать()
 
-        Ответить("Yes")
-        Форма.УдалитьСотрудникаToolStripMenuItem.PerformClick()
+        Нажать(Форма.УдалитьСотрудникаToolStripMenuItem, "Yes")
 
         Assert.Equal({"С1", "С3", "", "МОЛОКО НА ДЕНЬ"}, Сохранённые(Форма, "ФИО"))
         Assert.Equal({"1", "2", "", ""}, Сохранённые(Форма, "Номер"))
@@ -136,14 +132,12 @@ Public Class ТабельTests
         Январь2024(Форма, "281")
 
         Форма.Grid2.CurrentCell = Форма.Grid2("Д5", 0)
-        Подождать()
-        Форма.УстановитьВыходнойToolStripMenuItem.PerformClick()
+        Нажать(Форма.УстановитьВыходнойToolStripMenuItem)
         Assert.Equal(Зелёный, Форма.Grid2.Columns("Д5").DefaultCellStyle.BackColor)
         Assert.Equal(New Byte() {5, 6, 7, 13, 14, 20, 21, 27, 28}, CType(Сохранено().tblДата.Rows(1)("Выходные"), Byte()))
 
         Форма.Grid2.CurrentCell = Форма.Grid2("Д6", 0)
-        Подождать()
-        Форма.УстановитьРабочийToolStripMenuItem.PerformClick()
+        Нажать(Форма.УстановитьРабочийToolStripMenuItem)
         Assert.Equal(Color.White, Форма.Grid2.Columns("Д6").DefaultCellStyle.BackColor)
         Assert.Equal(New Byte() {5, 7, 13, 14, 20, 21, 27, 28}, CType(Сохранено().tblДата.Rows(1)("Выходные"), Byte()))
     End Sub
@@ -154,9 +148,7 @@ Public Class ТабельTests
         Январь2024(Форма, "281", "051")
         Форма.Grid2("Д10", 0).Value = "3"
         Форма.Grid2.CurrentCell = Форма.Grid2("Д10", 0)
-        Подождать()
-
-        Форма.ВыделенныйСотрудникToolStripMenuItem.PerformClick()
+        Нажать(Форма.ВыделенныйСотрудникToolStripMenuItem)
         ' Days 1-9 keep 1, 5, 2, 3, 4, 1, 5, 2, 3; from day 10 the rotation goes on from "3".
         Assert.Equal({"1", "5", "2", "3", "4", "1", "5", "2", "3", "3", "4", "1", "5", "2"}, Дни(Форма, 0, 1, 14))
         Assert.Equal("4", Форма.Grid2("Д31", 0).Value)
@@ -213,8 +205,7 @@ Public Class ТабельTests
         Форма.НовыйМесяцToolStripMenuItem.PerformClick()
         Global.Employees_database.My.MySettings.Default.ТекущийМесяц = 0
 
-        Ответить("No")
-        Форма.ВыходToolStripMenuItem.PerformClick()
+        Нажать(Форма.ВыходToolStripMenuItem, "No")
         Assert.True(Форма.Visible)
         Assert.Equal(0, Global.Employees_database.My.MySettings.Default.ТекущийМесяц)
 
