@@ -27,9 +27,9 @@ Partial Public Class frmТабель
                     If Месяц("ДатаID") = ДатаПредыдущегоТабеля Then
                         Строка = .Rows.Add() : Строка("ДатаID") = ДатаID
                         ' Copies from column 2 up to, not including, the last 63 columns (c1..c31,
-                        ' s1..s32). Those 63 columns must stay at the end of the table. Day columns, СледМесяц and
-                        ' ИтогоМолоко are skipped so the new month starts empty. Only "д1" is
-                        ' filled, from the old СледМесяц, and "s1" from "s32".
+                        ' s1..s32). Those 63 columns must stay at the end of the table. Day columns,
+                        ' СледМесяц and ИтогоМолоко are skipped so the new month starts empty. Only
+                        ' "д1" is filled, from the old СледМесяц, and "s1" from "s32".
                         For c = 2 To .Columns.Count - 32 - 31 - 1
                             s = .Columns(c).ColumnName
                             ' And binds tighter than Or, so this reads as (day column) Or

@@ -32,7 +32,7 @@ Public Class ТабельTests
             .Item("Год") = "2023"
         End With
         Dim Сменный As DataSet1.tblСотрудникиRow = ДобавитьСотрудника(Форма, "Иванов", "281")
-        Сменный("СледМесяц") = "2" : Сменный("s32") = "3"
+        Сменный("СледМесяц") = "2" : Сменный("s32") = "3" : Сменный("c1") = "болел"
         Dim Дневной As DataSet1.tblСотрудникиRow = ДобавитьСотрудника(Форма, "Петров", "051")
 
         Форма.НовыйМесяцToolStripMenuItem.PerformClick()
@@ -49,6 +49,8 @@ Public Class ТабельTests
         ' д1 comes from СледМесяц, s1 from s32, and the rotation 1, 5, 2, 3, 4 goes on from there.
         Assert.Equal({"2", "3", "4", "1", "5", "2"}, Enumerable.Range(1, 6).Select(Function(d) Строки(0)("д" & d).ToString).ToArray)
         Assert.Equal({"3", "4", "1"}, Enumerable.Range(1, 3).Select(Function(d) Строки(0)("s" & d).ToString).ToArray)
+        ' The previous month's comments stay with it.
+        Assert.Equal("", Строки(0)("c1").ToString)
         ' Mode 051 works every day but the days off.
         Assert.Equal("51", Строки(1)("д5"))
         Assert.Equal("", Строки(1)("д6"))
