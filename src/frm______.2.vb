@@ -132,6 +132,14 @@ Partial Public Class frmТабель
 
     End Sub
 
+    ''' <summary>
+    ''' Mono keeps Grid2's row position when the month changes and fails where the next month has
+    ''' fewer rows, so Grid2 goes back to its first row before the month is left.
+    ''' </summary>
+    Private Sub Grid1_RowLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Grid1.RowLeave
+        TblДатаtblСотрудникиBindingSource.Position = 0
+    End Sub
+
     Private Sub НовыйМесяцToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles НовыйМесяцToolStripMenuItem.Click, ToolStripButton1.Click
         Dim Cur As DataGridView = Grid1
         Dim Новые As Date

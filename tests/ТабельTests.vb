@@ -97,6 +97,11 @@ Public Class ТабельTests
         Assert.Equal(Зелёный, Колонки("Д1").DefaultCellStyle.BackColor)
         Assert.Equal(Color.White, Колонки("Д3").DefaultCellStyle.BackColor)
         Assert.Equal(Color.FromArgb(224, 224, 224), Форма.Grid2("Д2", 0).Style.ForeColor)
+
+        ' From апрель's last row back to февраль, which has fewer rows.
+        Форма.Grid2.CurrentCell = Форма.Grid2("Д1", 2)
+        Форма.Grid1.CurrentCell = Форма.Grid1("Месяц", 0)
+        Assert.Equal(2, Форма.Grid2.RowCount)
     End Sub
 
     <Fact>
