@@ -6,7 +6,8 @@ Public Class frmЗначения
     ''' <summary>
     ''' The form is the default instance and ShowDialog only hides it, so Load runs once; it is
     ''' filled each time it becomes visible. Both days start at the current day cell, e.g. "Д12"
-    ''' gives 12, and cannot pass the month's last visible day column.
+    ''' gives 12, or at day 1 from a cell that is not a day, and cannot pass the month's last
+    ''' visible day column.
     ''' </summary>
     Private Sub frmЗначения_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         If Not Visible Then Exit Sub
@@ -17,7 +18,7 @@ Public Class frmЗначения
             Next
             ' The maximum is set before the value, so a day past the previous month's end fits.
             ДеньС.Maximum = Дней : ДеньПо.Maximum = Дней
-            ДеньС.Value = Val(Mid(.Columns(.CurrentCell.ColumnIndex).Name, 2))
+            ДеньС.Value = Math.Max(1, Val(Mid(.Columns(.CurrentCell.ColumnIndex).Name, 2)))
             ДеньПо.Value = ДеньС.Value
         End With
         ОписаниеLabel.Text = Значение & " - " & Описание

@@ -42,6 +42,28 @@ Public Class ЗначенияTests
     End Sub
 
     <Fact>
+    Public Sub Values_FromCellThatIsNotADay_StartAtDayOne()
+        Dim Форма As frmТабель = ОткрытьТабель()
+        Январь2024(Форма, "281", "281")
+        Нажать(Форма.ВесьМесяцToolStripMenuItem)
+        Форма.Grid2.CurrentCell = Форма.Grid2("ФИО", 0)
+
+        Dim Описание As String = Nothing, С, По As Decimal
+        КогдаОткроется(Of frmЗначения)(
+            Sub(Окно)
+                Описание = Окно.ОписаниеLabel.Text : С = Окно.ДеньС.Value : По = Окно.ДеньПо.Value
+                Окно.OKButton.PerformClick()
+            End Sub)
+        Нажать(Форма.ББольничныйToolStripMenuItem)
+
+        Assert.Equal("Б - больничный", Описание)
+        Assert.Equal({1D, 1D}, {С, По})
+        Dim Строки As DataRow() = Сохранено().tblСотрудники.Select("ФИО LIKE 'С*'").Skip(2).ToArray
+        Assert.Equal({"Б", "5"}, {Строки(0)("д1").ToString, Строки(0)("д2").ToString})
+        Assert.Equal("1", Строки(1)("д1"))
+    End Sub
+
+    <Fact>
     Public Sub Comment_SetsAndClearsDayComment()
         Dim Форма As frmТабель = ОткрытьТабель()
         Форма.НовыйМесяцToolStripMenuItem.PerformClick()

@@ -14,13 +14,13 @@ Public Class ТабельTests
         Dim База As String = mdlMain.DatabaseName
         ЗакрытьТабель()
 
-        Global.Employees_database.My.MySettings.Default.ТекущийМесяц = 0
+        Global.Employees_database.My.MySettings.Default.ТекущийМесяц = 1
         Форма = ОткрытьТабель(База)
 
         Assert.Equal(2, Форма.Grid1.RowCount)
-        Assert.Equal(0, Форма.Grid1.CurrentRow.Index)
-        Dim Первый As Date = New Date(Now.Year, Now.Month, 1)
-        Assert.Equal(Форма.Grid1("Месяц", 0).Value & " " & Первый.Year & " года", Форма.mLabel.Text)
+        Assert.Equal(1, Форма.Grid1.CurrentRow.Index)
+        Dim Второй As Date = New Date(Now.Year, Now.Month, 1).AddMonths(1)
+        Assert.Equal(Форма.Grid1("Месяц", 1).Value & " " & Второй.Year & " года", Форма.mLabel.Text)
     End Sub
 
     <Fact>
