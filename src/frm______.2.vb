@@ -26,6 +26,8 @@ Partial Public Class frmТабель
                 ' Answering No cancels closing.
                 If Grid1.CurrentRow IsNot Nothing Then My.Settings.ТекущийМесяц = Grid1.CurrentRow.Index
                 e.Cancel = False
+                ' Disposed here: left to the finalizer, Mono lays frmСотрудник out again after its fonts are gone.
+                My.Forms.frmСотрудник = Nothing
                 My.Forms.frmSplash.Close()
             Case MsgBoxResult.No
                 e.Cancel = True
