@@ -11,8 +11,8 @@ Partial Public Class frmТабель
         Dim CoordRange As Microsoft.Office.Interop.Excel.Range
         Dim vIndexAdd As Integer
 
-        ' Every runtime error in this sub jumps to Err_Handler, not only a failed Excel start, and
-        ' every one shows the same "Excel not installed" message.
+        ' Every runtime error in this sub jumps to Err_Handler; only a failed Excel start is told as
+        ' "Excel not installed".
         On Error GoTo Err_Handler
         Me.Cursor = Cursors.WaitCursor
         ' DoEvents lets the wait cursor paint before the Excel start blocks the UI thread.
@@ -51,7 +51,7 @@ Partial Public Class frmТабель
             Excelsheet.Cells(1, 2) = "ФИО"
             Excelsheet.Cells(1, 2).HorizontalAlignment = 3
             Excelsheet.Cells(1, 2).BorderAround(, Microsoft.Office.Interop.Excel.XlBorderWeight.xlThin, Microsoft.Office.Interop.Excel.XlColorIndex.xlColorIndexAutomatic)
-            Excelsheet.Cells(2, 1).BorderAround(, Microsoft.Office.Interop.Excel.XlBorderWeight.xlThin, Microsoft.Office.Interop.Excel.XlColorIndex.xlColorIndexAutomatic)
+            Excelsheet.Cells(2, 2).BorderAround(, Microsoft.Office.Interop.Excel.XlBorderWeight.xlThin, Microsoft.Office.Interop.Excel.XlColorIndex.xlColorIndexAutomatic)
 
             CoordRange = Excelsheet.Cells(1, 3)
             CoordRange.WrapText = True
@@ -102,7 +102,7 @@ Partial Public Class frmТабель
                                     ' among other employees with the same shift that day. The
                                     ' result is coloured with the same table as the Режим column.
                                     CoordRange.Value2 = ПолучитьРежим(r - 1, c, .Item(q - 1, r - 1).Value.ToString)
-                                    Select Case CoordRange.Value2.ToString
+                                    Select Case Convert.ToString(CoordRange.Value2)
                                         Case "281"
                                             CoordRange.Interior.ColorIndex = 34
                                         Case "282"
@@ -124,7 +124,7 @@ Partial Public Class frmТабель
                     If .Columns(q - 1).Name = "Режим" Then
                         CoordRange.Value2 = .Item(q - 1, r - 1).Value
                         ' This colour table repeats the one above; keep both in step.
-                        Select Case CoordRange.Value2.ToString
+                        Select Case Convert.ToString(CoordRange.Value2)
                             Case "281"
                                 CoordRange.Interior.ColorIndex = 34
                             Case "282"
@@ -175,7 +175,13 @@ Partial Public Class frmТабель
         Exit Sub
 Err_Handler:
         Me.Cursor = Cursors.Default
-        MsgBox(("Microsoft Excel не установлен"), MsgBoxStyle.Exclamation, ("Табель"))
+        If strExcel Is Nothing Then
+            MsgBox(("Microsoft Excel не установлен"), MsgBoxStyle.Exclamation, ("Табель"))
+        Else
+            ' Excel has started: the error is told as it is, and the hidden Excel is closed.
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation, ("Табель"))
+            strExcel.Quit()
+        End If
         Exit Sub
 
     End Sub

@@ -34,7 +34,7 @@ Module mdlMain
         ' Преобразовывает рисунок в массив байт
         Dim Str As New MemoryStream
         Img.Save(Str, Imaging.ImageFormat.Jpeg)
-        Dim buf As Byte() = Str.GetBuffer
+        Dim buf As Byte() = Str.ToArray
         Str.Close()
         Return buf
     End Function

@@ -20,6 +20,10 @@ Public Class Application
     Public ReadOnly Property Workbooks As New Workbooks
     Public ReadOnly Property ActiveWindow As New Window
 
+    ' No Excel process runs here, so there is nothing to end.
+    Public Sub Quit()
+    End Sub
+
     Private _visible As Boolean
     Public Property Visible As Boolean
         Get
@@ -170,7 +174,16 @@ Public Class Range
         End Set
     End Property
 
+    ' As in Excel, a cell given empty text or a null holds nothing: Value2 reads back Nothing.
+    Private _value2 As Object
     Public Property Value2 As Object
+        Get
+            Return _value2
+        End Get
+        Set(value As Object)
+            _value2 = If(value Is DBNull.Value OrElse "".Equals(value), Nothing, value)
+        End Set
+    End Property
     Public Property NumberFormat As Object
     Public Property HorizontalAlignment As Object
     Public Property VerticalAlignment As Object
