@@ -23,7 +23,7 @@ Partial Public Class frmТабель
         Dim ExcelBook As Microsoft.Office.Interop.Excel.Workbook = strExcel.Workbooks.Add
         'Устанавливаем первый лист как активный
         Dim Excelsheet As Microsoft.Office.Interop.Excel.Worksheet = CType(ExcelBook.Sheets(1), Microsoft.Office.Interop.Excel.Worksheet)
-        Dim i, j, r, c As Integer
+        Dim i, r, c As Integer
         With Excelsheet.PageSetup
             .Orientation = Microsoft.Office.Interop.Excel.XlPageOrientation.xlLandscape
             .TopMargin = 10

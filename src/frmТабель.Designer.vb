@@ -1,5 +1,3 @@
-Imports System.Drawing.Imaging
-Imports Microsoft.Office.Interop
 Partial Public Class frmТабель
     Inherits System.Windows.Forms.Form
 

@@ -19,7 +19,7 @@ Partial Public Class frmТабель
                 ' Grid1 must have at least two rows, or the row index becomes negative.
                 Dim ДатаПредыдущегоТабеля As Integer = Grid1.Item("ДатаID", Grid1.RowCount - 2).Value
 
-                Dim Месяц As DataRow, Совпадение As Boolean, s As String
+                Dim Месяц As DataRow, s As String
                 ' A VB For bound is evaluated once, so rows added inside the loop are not visited
                 ' again and are never copied twice.
                 For i = 0 To .Rows.Count - 1
@@ -136,7 +136,7 @@ Partial Public Class frmТабель
     ''' Employee rows are 0 to RowCount-3.
     ''' </summary>
     Public Sub РасчитатьМолоко()
-        Dim Д0, Д1, ИтогоС, ИтогоПо As String
+        Dim Д0, Д1 As String
         Dim ПоследнийСтолбец As Boolean = False
 
         With Grid2
@@ -213,7 +213,6 @@ Partial Public Class frmТабель
     ''' </summary>
     Private Sub Grid2_RowsAdded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles Grid2.RowsAdded
         Dim Д0, Д1 As String
-        Dim ИД As Integer
 
         With Grid2
             Dim f, t As Integer
@@ -235,8 +234,6 @@ Partial Public Class frmТабель
                             ' the day-off colour again once a comment is cleared.
                             .Item(Д1, i).Style.BackColor = .Columns(Д1).DefaultCellStyle.BackColor
                         End If
-                        ИД = Val(.Item("СотрудникID", i).Value.ToString)
-                        Dim СотрудникRow As DataRow = DataSet1.tblСотрудники.FindByСотрудникID(ИД)
                     End If
                 Next
                 Д1 = "СледМесяц"

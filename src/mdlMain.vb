@@ -1,5 +1,4 @@
 Imports System.IO
-Imports Microsoft.Win32
 
 Module mdlMain
     Public DatabaseName As String = Application.StartupPath & "\Database.xml"
