@@ -19,12 +19,12 @@ Partial Public Class frmТабель
                 ' Grid1 must have at least two rows, or the row index becomes negative.
                 Dim ДатаПредыдущегоТабеля As Integer = Grid1.Item("ДатаID", Grid1.RowCount - 2).Value
 
-                Dim Месяц As DataRow, s As String
+                Dim ПрежняяСтрока As DataRow, s As String
                 ' A VB For bound is evaluated once, so rows added inside the loop are not visited
                 ' again and are never copied twice.
                 For i = 0 To .Rows.Count - 1
-                    Месяц = .Rows(i)
-                    If Месяц("ДатаID") = ДатаПредыдущегоТабеля Then
+                    ПрежняяСтрока = .Rows(i)
+                    If ПрежняяСтрока("ДатаID") = ДатаПредыдущегоТабеля Then
                         Строка = .Rows.Add() : Строка("ДатаID") = ДатаID
                         ' Copies from column 2 up to, not including, the last 63 columns (c1..c31,
                         ' s1..s32). Those 63 columns must stay at the end of the table. Day columns,
@@ -36,11 +36,11 @@ Partial Public Class frmТабель
                             ' СледМесяц Or ИтогоМолоко. Val of a non-numeric tail is 0, so names
                             ' like "дата" are not skipped.
                             If Strings.Left(s, 1) = "д" And Val(Mid(s, 2)) > 0 Or s = "СледМесяц" Or s = "ИтогоМолоко" Then Continue For
-                            Строка.Item(c) = Месяц.Item(c)
+                            Строка.Item(c) = ПрежняяСтрока.Item(c)
                         Next
 
-                        Строка.Item("д1") = Месяц.Item("СледМесяц")
-                        Строка.Item("s1") = Месяц.Item("s32")
+                        Строка.Item("д1") = ПрежняяСтрока.Item("СледМесяц")
+                        Строка.Item("s1") = ПрежняяСтрока.Item("s32")
                     End If
                 Next
             End If
@@ -150,60 +150,60 @@ Partial Public Class frmТабель
                 ' СледМесяц and the loop stops.
                 If Not .Columns(Д1).Visible Then Д1 = "СледМесяц" : ПоследнийСтолбец = True
 
-                Dim ЭтоДол As Integer = 0
+                Dim МолокоЗаДень As Integer = 0
                 ' A day counts "51", "2" or "3" on that day plus "1" on the following day.
                 ' Example: two "2" on day 5 and one "1" on day 6 give 3 for day 5.
                 For j As Integer = 0 To .RowCount - 3
                     Select Case .Item(Д0, j).Value.ToString
-                        Case "51", "2", "3" : ЭтоДол += 1
+                        Case "51", "2", "3" : МолокоЗаДень += 1
                     End Select
 
                     Select Case .Item(Д1, j).Value.ToString
-                        Case "1" : ЭтоДол += 1
+                        Case "1" : МолокоЗаДень += 1
                     End Select
                 Next
-                .Item(Д0, .RowCount - 1).Value = ЭтоДол.ToString
+                .Item(Д0, .RowCount - 1).Value = МолокоЗаДень.ToString
 
                 If ПоследнийСтолбец Then Exit For
             Next
 
-            Dim ЭтоДол1, Работа1, СтолбцовДля1 As Integer
-            Dim ЭтоДол2, Работа2 As Integer
+            Dim МолокоСотрудника, ДнейОтсутствия, ВидимыхДней As Integer
+            Dim ИтогоПоДням, ИтогоПоСотрудникам As Integer
             For i = 0 To .RowCount - 3
-                ЭтоДол1 = 0 : Работа1 = 0 : СтолбцовДля1 = 0
+                МолокоСотрудника = 0 : ДнейОтсутствия = 0 : ВидимыхДней = 0
 
                 For j = 1 To 31
                     Д0 = "Д" & j.ToString
                     If .Columns(Д0).Visible Then
-                        СтолбцовДля1 += 1
+                        ВидимыхДней += 1
                         Select Case .Item(Д0, i).Value.ToString
-                            Case "51", "1", "2", "3" : ЭтоДол1 += 1
-                            Case "Б", "Дон", "От", "Уч" : Работа1 += 1
+                            Case "51", "1", "2", "3" : МолокоСотрудника += 1
+                            Case "Б", "Дон", "От", "Уч" : ДнейОтсутствия += 1
                         End Select
                     End If
                 Next
                 ' A "1" belongs to the previous day. A "1" on day 1 belongs to last month, and a
                 ' "1" in СледМесяц to this one, unless every visible day holds Б, Дон, От or Уч.
-                If .Item("Д1", i).Value.ToString = "1" Then ЭтоДол1 -= 1
-                If Работа1 <> СтолбцовДля1 Then
-                    If .Item("СледМесяц", i).Value.ToString = "1" Then ЭтоДол1 += 1
+                If .Item("Д1", i).Value.ToString = "1" Then МолокоСотрудника -= 1
+                If ДнейОтсутствия <> ВидимыхДней Then
+                    If .Item("СледМесяц", i).Value.ToString = "1" Then МолокоСотрудника += 1
                 End If
 
-                .Item("ИтогоМолоко", i).Value = ЭтоДол1.ToString
+                .Item("ИтогоМолоко", i).Value = МолокоСотрудника.ToString
             Next
 
-            ЭтоДол2 = 0 : Работа2 = 0
+            ИтогоПоДням = 0 : ИтогоПоСотрудникам = 0
             For i = 1 To 31
                 If .Columns("Д" & i.ToString).Visible Then
-                    ЭтоДол2 += Val(.Item("Д" & i.ToString, .RowCount - 1).Value.ToString)
+                    ИтогоПоДням += Val(.Item("Д" & i.ToString, .RowCount - 1).Value.ToString)
                 End If
             Next
             For i = 0 To .RowCount - 3
-                Работа2 += Val(.Item("ИтогоМолоко", i).Value.ToString)
+                ИтогоПоСотрудникам += Val(.Item("ИтогоМолоко", i).Value.ToString)
             Next
             ' Shown as "sum of daily counts \ sum of employee counts", e.g. "42 \ 42", so any
             ' mismatch between the two ways of counting is visible.
-            .Item("ИтогоМолоко", .RowCount - 1).Value = ЭтоДол2.ToString & " \ " & Работа2.ToString
+            .Item("ИтогоМолоко", .RowCount - 1).Value = ИтогоПоДням.ToString & " \ " & ИтогоПоСотрудникам.ToString
         End With
     End Sub
 
@@ -212,7 +212,7 @@ Partial Public Class frmТабель
     ''' comment in cN get a blue background.
     ''' </summary>
     Private Sub Grid2_RowsAdded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles Grid2.RowsAdded
-        Dim Д0, Д1 As String
+        Dim Комментарий, День As String
 
         With Grid2
             Dim f, t As Integer
@@ -220,27 +220,27 @@ Partial Public Class frmТабель
 
             For i = f To t
                 For d = 1 To 31
-                    Д1 = "Д" & d.ToString : Д0 = "c" & d.ToString
-                    If .Columns(Д1).Visible Then
+                    День = "Д" & d.ToString : Комментарий = "c" & d.ToString
+                    If .Columns(День).Visible Then
 
-                        Select Case .Item(Д1, i).Value.ToString
-                            Case "4", "5" : .Item(Д1, i).Style.ForeColor = Color.FromArgb(224, 224, 224)
-                            Case Else : .Item(Д1, i).Style.ForeColor = Color.Black
+                        Select Case .Item(День, i).Value.ToString
+                            Case "4", "5" : .Item(День, i).Style.ForeColor = Color.FromArgb(224, 224, 224)
+                            Case Else : .Item(День, i).Style.ForeColor = Color.Black
                         End Select
-                        If .Item(Д0, i).Value.ToString <> "" Then
-                            .Item(Д1, i).Style.BackColor = Color.FromArgb(192, 192, 255)
+                        If .Item(Комментарий, i).Value.ToString <> "" Then
+                            .Item(День, i).Style.BackColor = Color.FromArgb(192, 192, 255)
                         Else
                             ' The cell style overrides the column default, so it is reset to show
                             ' the day-off colour again once a comment is cleared.
-                            .Item(Д1, i).Style.BackColor = .Columns(Д1).DefaultCellStyle.BackColor
+                            .Item(День, i).Style.BackColor = .Columns(День).DefaultCellStyle.BackColor
                         End If
                     End If
                 Next
-                Д1 = "СледМесяц"
-                If .Columns(Д1).Visible Then
-                    Select Case .Item(Д1, i).Value.ToString
-                        Case "4", "5" : .Item(Д1, i).Style.ForeColor = Color.FromArgb(224, 224, 224)
-                        Case Else : .Item(Д1, i).Style.ForeColor = Color.Black
+                День = "СледМесяц"
+                If .Columns(День).Visible Then
+                    Select Case .Item(День, i).Value.ToString
+                        Case "4", "5" : .Item(День, i).Style.ForeColor = Color.FromArgb(224, 224, 224)
+                        Case Else : .Item(День, i).Style.ForeColor = Color.Black
                     End Select
                 End If
             Next
@@ -248,27 +248,27 @@ Partial Public Class frmТабель
     End Sub
 
     Public Sub РасставитьЦвета(ByVal r As Integer)
-        Dim Д1, Д0 As String
+        Dim День, Комментарий As String
         With Grid2
             For d = 1 To 31
-                Д1 = "Д" & d.ToString : Д0 = "c" & d.ToString
-                If .Columns(Д1).Visible Then
-                    Select Case .Item(Д1, r).Value.ToString
-                        Case "4", "5" : .Item(Д1, r).Style.ForeColor = Color.FromArgb(224, 224, 224)
-                        Case Else : .Item(Д1, r).Style.ForeColor = Color.Black
+                День = "Д" & d.ToString : Комментарий = "c" & d.ToString
+                If .Columns(День).Visible Then
+                    Select Case .Item(День, r).Value.ToString
+                        Case "4", "5" : .Item(День, r).Style.ForeColor = Color.FromArgb(224, 224, 224)
+                        Case Else : .Item(День, r).Style.ForeColor = Color.Black
                     End Select
-                    If .Item(Д0, r).Value.ToString <> "" Then
-                        .Item(Д1, r).Style.BackColor = Color.FromArgb(192, 192, 255)
+                    If .Item(Комментарий, r).Value.ToString <> "" Then
+                        .Item(День, r).Style.BackColor = Color.FromArgb(192, 192, 255)
                     Else
-                        .Item(Д1, r).Style.BackColor = .Columns(Д1).DefaultCellStyle.BackColor
+                        .Item(День, r).Style.BackColor = .Columns(День).DefaultCellStyle.BackColor
                     End If
                 End If
             Next
-            Д1 = "СледМесяц"
-            If .Columns(Д1).Visible Then
-                Select Case .Item(Д1, r).Value.ToString
-                    Case "4", "5" : .Item(Д1, r).Style.ForeColor = Color.FromArgb(224, 224, 224)
-                    Case Else : .Item(Д1, r).Style.ForeColor = Color.Black
+            День = "СледМесяц"
+            If .Columns(День).Visible Then
+                Select Case .Item(День, r).Value.ToString
+                    Case "4", "5" : .Item(День, r).Style.ForeColor = Color.FromArgb(224, 224, 224)
+                    Case Else : .Item(День, r).Style.ForeColor = Color.Black
                 End Select
             End If
 

@@ -5,7 +5,7 @@ Partial Public Class frmТабель
     ''' Index 0 is empty, so month numbers 1 to 12 index the names directly. Both the row parser and
     ''' the new-month code depend on this exact text.
     ''' </summary>
-    Dim Month As Object() = {"", "январь", "февраль", "март", "апрель", "май", "июнь", "июль", "август", _
+    Dim НазванияМесяцев As Object() = {"", "январь", "февраль", "март", "апрель", "май", "июнь", "июль", "август", _
                              "сентябрь", "октябрь", "ноябрь", "декабрь"}
 
     Public Sub New()
@@ -48,7 +48,6 @@ Partial Public Class frmТабель
     End Sub
 
     Private Sub Grid1_RowEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Grid1.RowEnter
-        Dim Cur As DataGridView = Grid1
         Dim Obj As Object
         Dim Year As Integer
         Dim Month As Integer = 0
@@ -56,40 +55,40 @@ Partial Public Class frmТабель
 
         ' While a month row is being removed, Mono enters the next row by its old index, which holds
         ' no month any more; УдалитьМесяц enters the current month once the row is gone.
-        If Cur("ДатаID", e.RowIndex).Value Is Nothing Then Exit Sub
+        If Grid1("ДатаID", e.RowIndex).Value Is Nothing Then Exit Sub
 
         ' Mono's BindingSource hears no change of month when the first month is loaded or added,
         ' and Grid2 keeps the columns it found before there was a month: EndInit makes the
         ' BindingSource take the current month's employees, and binding Grid2 again finds them.
         CType(TblДатаtblСотрудникиBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Grid2.DataSource = Nothing : Grid2.DataSource = TblДатаtblСотрудникиBindingSource
-        mLabel.Text = Cur("Месяц", e.RowIndex).Value.ToString & " " & Cur("Год", e.RowIndex).Value.ToString & " года"
-        Year = Val(Cur("Год", e.RowIndex).Value)
+        mLabel.Text = Grid1("Месяц", e.RowIndex).Value.ToString & " " & Grid1("Год", e.RowIndex).Value.ToString & " года"
+        Year = Val(Grid1("Год", e.RowIndex).Value)
 
-        Select Case Cur("Месяц", e.RowIndex).Value.ToString
-            Case Me.Month(1)
+        Select Case Grid1("Месяц", e.RowIndex).Value.ToString
+            Case НазванияМесяцев(1)
                 Month = 1
-            Case Me.Month(2)
+            Case НазванияМесяцев(2)
                 Month = 2
-            Case Me.Month(3)
+            Case НазванияМесяцев(3)
                 Month = 3
-            Case Me.Month(4)
+            Case НазванияМесяцев(4)
                 Month = 4
-            Case Me.Month(5)
+            Case НазванияМесяцев(5)
                 Month = 5
-            Case Me.Month(6)
+            Case НазванияМесяцев(6)
                 Month = 6
-            Case Me.Month(7)
+            Case НазванияМесяцев(7)
                 Month = 7
-            Case Me.Month(8)
+            Case НазванияМесяцев(8)
                 Month = 8
-            Case Me.Month(9)
+            Case НазванияМесяцев(9)
                 Month = 9
-            Case Me.Month(10)
+            Case НазванияМесяцев(10)
                 Month = 10
-            Case Me.Month(11)
+            Case НазванияМесяцев(11)
                 Month = 11
-            Case Me.Month(12)
+            Case НазванияМесяцев(12)
                 Month = 12
         End Select
 
@@ -125,7 +124,7 @@ Partial Public Class frmТабель
 
         ' DBNull is turned into Nothing before use, because a month with no saved days off holds
         ' DBNull.
-        Obj = DataSet1.tblДата.FindByДатаID(Cur("ДатаID", e.RowIndex).Value).Item("Выходные")
+        Obj = DataSet1.tblДата.FindByДатаID(Grid1("ДатаID", e.RowIndex).Value).Item("Выходные")
         If Obj Is DBNull.Value Then Obj = Nothing
         РасставитьВыходные(Obj)
         ' Mono raises no RowsAdded for bound rows, so the month's rows are coloured here, once
@@ -143,8 +142,7 @@ Partial Public Class frmТабель
     End Sub
 
     Private Sub НовыйМесяцToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles НовыйМесяцToolStripMenuItem.Click, ToolStripButton1.Click
-        Dim Cur As DataGridView = Grid1
-        Dim Новые As Date
+        Dim НачалоМесяца As Date
         Dim Дата As DataRow = DataSet1.tblДата.Rows.Add()
         Dim Выходные() As Byte
         Dim D As Date
@@ -153,71 +151,71 @@ Partial Public Class frmТабель
         ' The next month follows the last existing month row (RowCount - 2). December rolls over
         ' into January of the next year; for example, "декабрь 2023" becomes "январь 2024". With
         ' no rows yet, the current month is used, and only its year and month matter.
-        If Cur.RowCount > 1 Then
-            Dim Year As String = Cur("Год", Cur.RowCount - 2).Value.ToString
-            Select Case Cur("Месяц", Cur.RowCount - 2).Value.ToString
-                Case Month(1)
-                    Дата("Месяц") = Month(2)
+        If Grid1.RowCount > 1 Then
+            Dim Year As String = Grid1("Год", Grid1.RowCount - 2).Value.ToString
+            Select Case Grid1("Месяц", Grid1.RowCount - 2).Value.ToString
+                Case НазванияМесяцев(1)
+                    Дата("Месяц") = НазванияМесяцев(2)
                     Дата("Год") = Year
-                    Новые = New Date(Val(Year), 2, 1)
-                Case Month(2)
-                    Дата("Месяц") = Month(3)
+                    НачалоМесяца = New Date(Val(Year), 2, 1)
+                Case НазванияМесяцев(2)
+                    Дата("Месяц") = НазванияМесяцев(3)
                     Дата("Год") = Year
-                    Новые = New Date(Val(Year), 3, 1)
-                Case Month(3)
-                    Дата("Месяц") = Month(4)
+                    НачалоМесяца = New Date(Val(Year), 3, 1)
+                Case НазванияМесяцев(3)
+                    Дата("Месяц") = НазванияМесяцев(4)
                     Дата("Год") = Year
-                    Новые = New Date(Val(Year), 4, 1)
-                Case Month(4)
-                    Дата("Месяц") = Month(5)
+                    НачалоМесяца = New Date(Val(Year), 4, 1)
+                Case НазванияМесяцев(4)
+                    Дата("Месяц") = НазванияМесяцев(5)
                     Дата("Год") = Year
-                    Новые = New Date(Val(Year), 5, 1)
-                Case Month(5)
-                    Дата("Месяц") = Month(6)
+                    НачалоМесяца = New Date(Val(Year), 5, 1)
+                Case НазванияМесяцев(5)
+                    Дата("Месяц") = НазванияМесяцев(6)
                     Дата("Год") = Year
-                    Новые = New Date(Val(Year), 6, 1)
-                Case Month(6)
-                    Дата("Месяц") = Month(7)
+                    НачалоМесяца = New Date(Val(Year), 6, 1)
+                Case НазванияМесяцев(6)
+                    Дата("Месяц") = НазванияМесяцев(7)
                     Дата("Год") = Year
-                    Новые = New Date(Val(Year), 7, 1)
-                Case Month(7)
-                    Дата("Месяц") = Month(8)
+                    НачалоМесяца = New Date(Val(Year), 7, 1)
+                Case НазванияМесяцев(7)
+                    Дата("Месяц") = НазванияМесяцев(8)
                     Дата("Год") = Year
-                    Новые = New Date(Val(Year), 8, 1)
-                Case Month(8)
-                    Дата("Месяц") = Month(9)
+                    НачалоМесяца = New Date(Val(Year), 8, 1)
+                Case НазванияМесяцев(8)
+                    Дата("Месяц") = НазванияМесяцев(9)
                     Дата("Год") = Year
-                    Новые = New Date(Val(Year), 9, 1)
-                Case Month(9)
-                    Дата("Месяц") = Month(10)
+                    НачалоМесяца = New Date(Val(Year), 9, 1)
+                Case НазванияМесяцев(9)
+                    Дата("Месяц") = НазванияМесяцев(10)
                     Дата("Год") = Year
-                    Новые = New Date(Val(Year), 10, 1)
-                Case Month(10)
-                    Дата("Месяц") = Month(11)
+                    НачалоМесяца = New Date(Val(Year), 10, 1)
+                Case НазванияМесяцев(10)
+                    Дата("Месяц") = НазванияМесяцев(11)
                     Дата("Год") = Year
-                    Новые = New Date(Val(Year), 11, 1)
-                Case Month(11)
-                    Дата("Месяц") = Month(12)
+                    НачалоМесяца = New Date(Val(Year), 11, 1)
+                Case НазванияМесяцев(11)
+                    Дата("Месяц") = НазванияМесяцев(12)
                     Дата("Год") = Year
-                    Новые = New Date(Val(Year), 12, 1)
-                Case Month(12)
-                    Дата("Месяц") = Month(1)
+                    НачалоМесяца = New Date(Val(Year), 12, 1)
+                Case НазванияМесяцев(12)
+                    Дата("Месяц") = НазванияМесяцев(1)
                     Дата("Год") = Year + 1
-                    Новые = New Date(Val(Year + 1), 1, 1)
+                    НачалоМесяца = New Date(Val(Year + 1), 1, 1)
             End Select
         Else
-            Дата("Месяц") = Month(Now.Month)
+            Дата("Месяц") = НазванияМесяцев(Now.Month)
             Дата("Год") = Now.Year.ToString
-            Новые = Now
+            НачалоМесяца = Now
         End If
 
         ' Weekend day numbers are collected in order. For example, a 30-day month starting on a
         ' Saturday gives 1, 2, 8, 9, 15, 16, 22, 23, 29, 30.
-        For Month As Integer = 1 To DateTime.DaysInMonth(Новые.Year, Новые.Month)
-            D = New Date(Новые.Year, Новые.Month, Month)
+        For День As Integer = 1 To DateTime.DaysInMonth(НачалоМесяца.Year, НачалоМесяца.Month)
+            D = New Date(НачалоМесяца.Year, НачалоМесяца.Month, День)
             If D.DayOfWeek = DayOfWeek.Saturday Or D.DayOfWeek = DayOfWeek.Sunday Then
                 ReDim Preserve Выходные(Количество)
-                Выходные(Количество) = Month
+                Выходные(Количество) = День
                 Количество = Количество + 1
             End If
         Next
@@ -356,18 +354,18 @@ Partial Public Class frmТабель
 		Dim i As Integer = 0 'позиция в массиве 'Смена'
 		Dim j As Integer = 0 'позиция в массиве 'Смена'
 		Dim z As Integer
-		Dim Режим As String
-		Dim Смена2 As String
+		Dim СменаДня As String
+		Dim ПлановаяСмена As String
 
 		With Me.Grid2
 			' Rows with mode "051" get no rotation. Each visible day becomes "51", or stays empty
 			' when its column carries the day-off colour.
 			If .Item("Режим", Row).Value.ToString <> "051" Then
 
-				Режим = .Item("Д" & Start.ToString, Row).Value.ToString
+				СменаДня = .Item("Д" & Start.ToString, Row).Value.ToString
 				' The start day's own value picks the rotation position, so that cell keeps its
 				' value. Any empty or unknown value restarts the cycle at "1".
-				Select Case Режим
+				Select Case СменаДня
 					Case "1"
 						i = 0
 					Case "2"
@@ -382,8 +380,8 @@ Partial Public Class frmТабель
 						i = 0
 				End Select
 
-				Смена2 = .Item("s1", Row).Value.ToString
-				Select Case Смена2
+				ПлановаяСмена = .Item("s1", Row).Value.ToString
+				Select Case ПлановаяСмена
 					Case "1"
 						j = 0
 					Case "2"
