@@ -18,11 +18,11 @@ Partial Public Class frmТабель
         ' DoEvents lets the wait cursor paint before the Excel start blocks the UI thread.
         System.Windows.Forms.Application.DoEvents()
         'Создаетем объект приложение
-        Dim strExcel As New Microsoft.Office.Interop.Excel.Application
+        Dim ExcelApp As New Microsoft.Office.Interop.Excel.Application
         'Создаем книгу
-        Dim ExcelBook As Microsoft.Office.Interop.Excel.Workbook = strExcel.Workbooks.Add
+        Dim ExcelBook As Microsoft.Office.Interop.Excel.Workbook = ExcelApp.Workbooks.Add
         'Устанавливаем первый лист как активный
-        Dim Excelsheet As Microsoft.Office.Interop.Excel.Worksheet = CType(ExcelBook.Sheets(1), Microsoft.Office.Interop.Excel.Worksheet)
+        Dim Excelsheet As Microsoft.Office.Interop.Excel.Worksheet = ExcelBook.Sheets(1)
         Dim i, r, c As Integer
         With Excelsheet.PageSetup
             .Orientation = Microsoft.Office.Interop.Excel.XlPageOrientation.xlLandscape
@@ -164,23 +164,23 @@ Partial Public Class frmТабель
 
             Next
             'freeze panes
-            strExcel.ActiveWindow.SplitColumn = 4
-            strExcel.ActiveWindow.SplitRow = 2
-            strExcel.ActiveWindow.FreezePanes = True
+            ExcelApp.ActiveWindow.SplitColumn = 4
+            ExcelApp.ActiveWindow.SplitRow = 2
+            ExcelApp.ActiveWindow.FreezePanes = True
         End With
         ' Excel is shown only once the sheet is complete; the workbook is not saved here.
-        strExcel.Visible = True
+        ExcelApp.Visible = True
 
         Me.Cursor = Cursors.Default
         Exit Sub
 Err_Handler:
         Me.Cursor = Cursors.Default
-        If strExcel Is Nothing Then
-            MsgBox(("Microsoft Excel не установлен"), MsgBoxStyle.Exclamation, ("Табель"))
+        If ExcelApp Is Nothing Then
+            MsgBox("Microsoft Excel не установлен", MsgBoxStyle.Exclamation, "Табель")
         Else
             ' Excel has started: the error is told as it is, and the hidden Excel is closed.
-            MsgBox(Err.Description, MsgBoxStyle.Exclamation, ("Табель"))
-            strExcel.Quit()
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation, "Табель")
+            ExcelApp.Quit()
         End If
         Exit Sub
 
@@ -206,7 +206,7 @@ Err_Handler:
                 ' The employee's own row is excluded, so their mode does not vote for itself.
                 If Row <> i Then
                     If .Item("s" & День.ToString, i).Value.ToString = Смена Then
-                        Mode = CInt(Val(.Item("Режим", i).Value.ToString))
+                        Mode = Val(.Item("Режим", i).Value.ToString)
 
                         If Mode > 0 Then
                             DayMode(Mode) = DayMode(Mode) + 1
@@ -295,24 +295,24 @@ Err_Handler:
         If ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Application.DoEvents()
 
-            Dim Color As Integer
+            Dim Цвет As Integer
             Dim Текущие As DataRow
 
             Dim IDСотр As Integer
             Dim Col As String
 
             ' The colour is stored as an ARGB integer.
-            Color = ColorDialog1.Color.ToArgb
+            Цвет = ColorDialog1.Color.ToArgb
 
             With Grid2
-                IDСотр = CInt(Val(.Item("СотрудникID", .CurrentRow.Index).Value.ToString))
+                IDСотр = Val(.Item("СотрудникID", .CurrentRow.Index).Value.ToString)
                 ' The first character of the column name is dropped, e.g. "Д12" gives "12" and
                 ' column "col12". A non-numeric name gives "col0".
-                Col = CStr(Val(Mid(.Columns(.CurrentCell.ColumnIndex).Name, 2)))
+                Col = Val(Mid(.Columns(.CurrentCell.ColumnIndex).Name, 2))
             End With
             Текущие = DataSet1.tblСотрудники.FindByСотрудникID(IDСотр)
             ' An unknown employee ID is ignored without notice.
-            If Not Текущие Is Nothing Then Текущие("col" & Col) = Color
+            If Not Текущие Is Nothing Then Текущие("col" & Col) = Цвет
 
         End If
 

@@ -59,7 +59,7 @@ Module mdlMain
         If S Is Nothing Or S Is DBNull.Value Then Return True
         For i As Integer = 1 To Len(S.ToString)
             ch = CChar(Mid(S.ToString, i, 1))
-            If ch <> " "c And Asc(ch) <> 10 And Asc(ch) <> 13 Then
+            If ch <> " "c And ch <> ControlChars.Lf And ch <> ControlChars.Cr Then
                 result &= ch
             End If
         Next
@@ -73,7 +73,7 @@ Module mdlMain
         Return True
 ErrHand:
         MsgBox("Ошибка при сохранении данных! Возможно диск защищен " &
-               "от записи или у вас нет прав доступа.", 48, My.Application.Info.Description)
+               "от записи или у вас нет прав доступа.", MsgBoxStyle.Exclamation, My.Application.Info.Description)
         Return False
     End Function
 
@@ -85,7 +85,7 @@ ErrHand:
         Return True
 ErrHand:
         MsgBox("Ошибка при загрузке данных! Возможно файл поврежден " &
-               "или у вас нет прав доступа.", 48, My.Application.Info.Description)
+               "или у вас нет прав доступа.", MsgBoxStyle.Exclamation, My.Application.Info.Description)
         Return False
     End Function
 
